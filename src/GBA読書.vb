@@ -4,6 +4,9 @@ Module GBA読書
 
     Private ReadOnly リーダー As New USBReader()
 
+    Private Const ダイオードOFF As String = "SRAM/FRAMの読書は電源/ダイオードスイッチを「③ダイオードOFF」にしてください。"
+    Private Const ダイオードON As String = "読書完了後は電源/ダイオードスイッチを「①ダイオードON」にしてください。"
+
     Public Sub LIST_MSG(msg As String)
         Form1.ListView1.Items.Add(msg).EnsureVisible()
     End Sub
@@ -50,19 +53,19 @@ Module GBA読書
     End Sub
 
     Public Sub GBA_SRAM_READ8000(adr As Integer, siz As Integer, t1 As Integer, t2 As Integer)
-        ダイオード("SRAM/FRAMの読書は電源/ダイオードスイッチを「③ダイオードOFF」にしてください。")
+        ダイオード(ダイオードOFF)
         読込8000(adr, siz, Function(a, n) リーダー.ReadRAM(a, n, t1, t2))
-        ダイオード("読書完了後は電源/ダイオードスイッチを「①ダイオードON」にしてください。")
+        ダイオード(ダイオードON)
     End Sub
 
     Public Sub GBA_SRAM書込み256(adr As Integer, siz As Integer, t1 As Integer, t2 As Integer)
-        ダイオード("SRAM/FRAMの読書は電源/ダイオードスイッチを「③ダイオードOFF」にしてください。")
+        ダイオード(ダイオードOFF)
         For p = 0 To siz - 1 Step 256
             Dim blk(Math.Min(256, siz - p) - 1) As Byte
             Array.Copy(WriteData, p, blk, 0, blk.Length)
             リーダー.WriteRAM(adr + p, blk, t1, t2)
         Next
-        ダイオード("読書完了後は電源/ダイオードスイッチを「①ダイオードON」にしてください。")
+        ダイオード(ダイオードON)
     End Sub
 
     '-------------------------------------------------選択中のFLASHバンク(512Kbit)から読込
