@@ -46,7 +46,7 @@ Public Class ROM読込
         LIST_MSG("")
     End Sub
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button_RAM書込.Click
+    Private Sub Button_RAM書込_Click(sender As Object, e As EventArgs) Handles Button_RAM書込.Click
         Dim adr As Integer = CInt("&H" & TextBox_RAM_W_ADDR.Text)
         Dim siz As Integer = CInt("&H" & TextBox_RAM_W_SIZE.Text)
 
