@@ -57,7 +57,7 @@ Partial Class ROM読込
         Me.Label9 = New System.Windows.Forms.Label()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Button_FLASH読込 = New System.Windows.Forms.Button()
-        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button_BANK = New System.Windows.Forms.Button()
         Me.Label_FL_CRC = New System.Windows.Forms.Label()
         Me.TextBox_BANK_NO = New System.Windows.Forms.TextBox()
         Me.Label11 = New System.Windows.Forms.Label()
@@ -389,7 +389,7 @@ Partial Class ROM読込
         '
         Me.GroupBox4.Controls.Add(Me.TextBox_FL_CNT2)
         Me.GroupBox4.Controls.Add(Me.Label_FL_CRC)
-        Me.GroupBox4.Controls.Add(Me.Button2)
+        Me.GroupBox4.Controls.Add(Me.Button_BANK)
         Me.GroupBox4.Controls.Add(Me.TextBox_FL_CNT1)
         Me.GroupBox4.Controls.Add(Me.Button_FLASH読込)
         Me.GroupBox4.Controls.Add(Me.TextBox_BANK_NO)
@@ -456,14 +456,14 @@ Partial Class ROM読込
         Me.Button_FLASH読込.Text = "読込"
         Me.Button_FLASH読込.UseVisualStyleBackColor = True
         '
-        'Button2
+        'Button_BANK
         '
-        Me.Button2.Location = New System.Drawing.Point(130, 79)
-        Me.Button2.Name = "Button2"
-        Me.Button2.Size = New System.Drawing.Size(75, 23)
-        Me.Button2.TabIndex = 3
-        Me.Button2.Text = "バンク"
-        Me.Button2.UseVisualStyleBackColor = True
+        Me.Button_BANK.Location = New System.Drawing.Point(130, 79)
+        Me.Button_BANK.Name = "Button_BANK"
+        Me.Button_BANK.Size = New System.Drawing.Size(75, 23)
+        Me.Button_BANK.TabIndex = 3
+        Me.Button_BANK.Text = "バンク"
+        Me.Button_BANK.UseVisualStyleBackColor = True
         '
         'Label_FL_CRC
         '
@@ -575,7 +575,7 @@ Partial Class ROM読込
     Friend WithEvents TextBox_W_RAM_CNT2 As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents Label_FL_CRC As System.Windows.Forms.Label
-    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button_BANK As System.Windows.Forms.Button
     Friend WithEvents Button_FLASH読込 As System.Windows.Forms.Button
     Friend WithEvents TextBox_FL_SIZE As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_FL_ADDR As System.Windows.Forms.TextBox

@@ -97,7 +97,7 @@ Public Class ROM読込
         End If
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button_BANK_Click(sender As Object, e As EventArgs) Handles Button_BANK.Click
         Dim BANK_NO As Integer = CInt("&H" & TextBox_BANK_NO.Text)
         GBA_FLASH_BANK(BANK_NO)
         ' The bank field holds one hex digit but is logged in decimal, so "A" shows as "BANK No

@@ -73,13 +73,13 @@ Public Class ROM読込Tests
         form.TextBox_FL_SIZE.Text = "9"
 
         form.TextBox_BANK_NO.Text = "1"
-        form.Button2.PerformClick()
+        form.Button_BANK.PerformClick()
         Assert.Equal({"BANK No 1", ""}, リスト().Skip(リスト().Length - 2))
         form.Button_FLASH読込.PerformClick()
         Assert.Equal(検査CRC, form.Label_FL_CRC.Text)
 
         form.TextBox_BANK_NO.Text = "0"
-        form.Button2.PerformClick()
+        form.Button_BANK.PerformClick()
         form.Button_FLASH読込.PerformClick()
         Assert.Equal(New Byte(8) {}, ReadData)
         ' The bank command is not stored as data.
