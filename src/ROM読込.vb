@@ -58,8 +58,7 @@ Public Class ROM読込
             ' cover the same length. Elements added when the file is shorter keep their default
             ' value.
             ReDim Preserve WriteData(siz - 1)
-            Dim crc As String = CRC計算(WriteData, 0, WriteData.Length - 1)
-            Label_RAM_W_CRC.Text = crc
+            Label_RAM_W_CRC.Text = CRC計算(WriteData, 0, WriteData.Length - 1)
 
             LIST_MSG("セーブデータ：書込開始")
 
